@@ -205,9 +205,9 @@ Module Module1
             MsgBox("Die Datei ist bereits vorhanden und wird nicht überschrieben:" & Chr(13) & Chr(10) & Datei, vbOKOnly, "Neue Datenbank erstellen")
             Exit Sub
         End If
-        Dim Conn_String As String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & Datei & ";"
-        CreateObject("ADOX.Catalog").Create(Conn_String)
-        Dim Verbindung As New OleDbConnection(Conn_String)
+        Dim Verbindungstext As String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & Datei & ";"
+        CreateObject("ADOX.Catalog").Create(Verbindungstext)
+        Dim Verbindung As New OleDbConnection(Verbindungstext)
         Verbindung.Open()
         Dim Befehl As New OleDbCommand("CREATE TABLE Verbrauch (Datum DATETIME, L1 TEXT, L2 TEXT, L3 TEXT, SPort1 TEXT, SPort2 TEXT, SPort3 TEXT, " &
             "SPort4 TEXT, SPort5 TEXT, SPort6 TEXT, SPort7 TEXT, SPort8 TEXT, SPort9 TEXT, SPort10 TEXT, SPort11 TEXT, SPort12 TEXT, " &
