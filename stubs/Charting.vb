@@ -104,11 +104,9 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
         Friend Reihe As Series
 
-        ' Ein Text als X wird zur Achsenbeschriftung, eine Zahl zum X-Wert
+        ' Das Programm gibt X immer als Text: er wird zur Achsenbeschriftung
         Public Sub AddXY(xValue As Object, yValue As Object)
-            Dim Punkt As New DataPoint(0, CDbl(yValue))
-            If TypeOf xValue Is String Then Punkt.AxisLabel = CStr(xValue) Else Punkt.XValue = CDbl(xValue)
-            Add(Punkt)
+            Add(New DataPoint(0, CDbl(yValue)) With {.AxisLabel = CStr(xValue)})
         End Sub
 
         Public Sub Invalidate()
