@@ -134,22 +134,22 @@ Module Module2
                     ' The compare is binary, so only an upper-case "T" matches.
                     If InStr(Form1.DataGridView1.Rows(Label_Zähler).Cells(20).Value.ToString, "T", CompareMethod.Binary) And StdFlag = True Then
                         'Drei Phasen werden dargestellt
+                        WertL1L2L3 = 0 : WertL1 = 0 : WertL2 = 0 'Summen für jede Tageszeile neu
                         For x = 1 To Form1.DataGridView1.RowCount - 1 'Zwischen nullstunden werden NULLEN noch vorhan 20.01.2020
-                            ' This test reads row 0 on every pass, not row x, so either every row
-                            ' from 1 on is summed or none is.
-                            If Form1.DataGridView1.Rows(0).Cells(22).Value <> "00:00" Then
-                                WertL1L2L3 += Form1.DataGridView1.Rows(x).Cells(1).Value
-                                WertL1 += Form1.DataGridView1.Rows(x).Cells(2).Value
-                                WertL2 += Form1.DataGridView1.Rows(x).Cells(3).Value
+                            ' Each later row is tested on its own: rows with "00:00" in cell 22 stay
+                            ' out of the sums, and "No CT" counts as zero.
+                            If Form1.DataGridView1.Rows(x).Cells(22).Value <> "00:00" Then
+                                WertL1L2L3 += IIf(Form1.DataGridView1.Rows(x).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(1).Value)
+                                WertL1 += IIf(Form1.DataGridView1.Rows(x).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(2).Value)
+                                WertL2 += IIf(Form1.DataGridView1.Rows(x).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(3).Value)
                             Else
                             End If
                         Next
                         ' Row 0 minus the sum of the later rows. Example: row 0 holds 100 and rows
-                        ' 1 and 2 hold 30 and 20, giving 50. When row 0 has "00:00" in cell 22 the
-                        ' sums stay as they were, so on the first such row row 0 is plotted whole.
-                        Wert1 = Form1.DataGridView1.Rows(0).Cells(1).Value - WertL1L2L3
-                        Wert2 = Form1.DataGridView1.Rows(0).Cells(2).Value - WertL1
-                        Wert3 = Form1.DataGridView1.Rows(0).Cells(3).Value - WertL2
+                        ' 1 and 2 hold 30 and 20, giving 50. A "No CT" in row 0 counts as zero.
+                        Wert1 = IIf(Form1.DataGridView1.Rows(0).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(1).Value) - WertL1L2L3
+                        Wert2 = IIf(Form1.DataGridView1.Rows(0).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(2).Value) - WertL1
+                        Wert3 = IIf(Form1.DataGridView1.Rows(0).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(3).Value) - WertL2
                         Wert4 = Wert1 + Wert2 + Wert3
                         ' Setting NullCheck to True makes the next block skip, so this row plots
                         ' the difference values instead of its own cells.
@@ -323,19 +323,19 @@ Module Module2
                     ' the binary compare.
                     If InStr(Form1.DataGridView1.Rows(Label_Zähler).Cells(20).Value.ToString, "T", CompareMethod.Binary) And StdFlag = True Then
                         'Drei Phasen werden dargestellt
+                        WertL1L2L3 = 0 : WertL1 = 0 : WertL2 = 0 'Summen für jede Tageszeile neu
                         For x = 1 To Form1.DataGridView1.RowCount - 1 'Zwischen nullstunden werden NULLEN noch vorhan 20.01.2020
-                            ' As in DiagrammArt0, row 0 is tested on every pass, so either all
-                            ' later rows are summed or none are.
-                            If Form1.DataGridView1.Rows(0).Cells(22).Value <> "00:00" Then
-                                WertL1L2L3 += Form1.DataGridView1.Rows(x).Cells(1).Value
-                                WertL1 += Form1.DataGridView1.Rows(x).Cells(2).Value
-                                WertL2 += Form1.DataGridView1.Rows(x).Cells(3).Value
+                            ' As in DiagrammArt0, each later row is tested on its own.
+                            If Form1.DataGridView1.Rows(x).Cells(22).Value <> "00:00" Then
+                                WertL1L2L3 += IIf(Form1.DataGridView1.Rows(x).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(1).Value)
+                                WertL1 += IIf(Form1.DataGridView1.Rows(x).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(2).Value)
+                                WertL2 += IIf(Form1.DataGridView1.Rows(x).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(3).Value)
                             Else
                             End If
                         Next
-                        Wert1 = Form1.DataGridView1.Rows(0).Cells(1).Value - WertL1L2L3
-                        Wert2 = Form1.DataGridView1.Rows(0).Cells(2).Value - WertL1
-                        Wert3 = Form1.DataGridView1.Rows(0).Cells(3).Value - WertL2
+                        Wert1 = IIf(Form1.DataGridView1.Rows(0).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(1).Value) - WertL1L2L3
+                        Wert2 = IIf(Form1.DataGridView1.Rows(0).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(2).Value) - WertL1
+                        Wert3 = IIf(Form1.DataGridView1.Rows(0).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(3).Value) - WertL2
                         Wert4 = Wert1 + Wert2 + Wert3
                         NullCheck = True
                     Else
@@ -503,9 +503,8 @@ Module Module2
         DiagrammAnsichten.Diagramm3.Series(14).Points.Clear() '//clear series points
         DiagrammAnsichten.Diagramm3.Series(15).Points.Invalidate() 'Erneuern					
         DiagrammAnsichten.Diagramm3.Series(15).Points.Clear() '//clear series points
-        ' This runs outside the Try. With no rows, Rows(-1) throws to the caller and the wait
-        ' cursor stays on.
-        DiagrammAnsichten.Diagramm3.Titles(1).Text = Left(Form1.DataGridView1.Rows(Form1.DataGridView1.RowCount - 1).Cells(21).Value.ToString, 10) & " - " & Left(Form1.DataGridView1.Rows(0).Cells(21).Value.ToString, 10)
+        ' This runs outside the Try. With no rows the subtitle keeps its previous text.
+        If Form1.DataGridView1.RowCount > 0 Then DiagrammAnsichten.Diagramm3.Titles(1).Text = Left(Form1.DataGridView1.Rows(Form1.DataGridView1.RowCount - 1).Cells(21).Value.ToString, 10) & " - " & Left(Form1.DataGridView1.Rows(0).Cells(21).Value.ToString, 10)
         DiagrammAnsichten.Diagramm3.Titles(0).ForeColor = Color.ForestGreen
         DiagrammAnsichten.Diagramm3.Titles(0).Text = "Verbrauchsanteile der einzelnen Verbraucher im definierter Zeitspanne"
         Try
@@ -513,74 +512,74 @@ Module Module2
             Dim G As Integer = 0
             If Form1.DataGridView1.RowCount > 0 Then 'Diagramm wird mit Inhalt gefüllt
                 For G = 0 To Form1.DataGridView1.RowCount - 1 'wenn noch etwas drin steht
-                    ' A "No CT" cell resets that sensor's sum to zero instead of skipping the row,
-                    ' so only rows after the last "No CT" count. Example: 5, "No CT", 7 gives 7.
+                    ' A "No CT" cell adds nothing to that sensor's sum. Example: 5, "No CT", 7
+                    ' gives 12.
                     ' Cells 4 to 11 feed the first eight sums, cells 12 to 19 the second eight.
                     If Form1.DataGridView1.Rows(G).Cells(4).Value.ToString <> "No CT" Then
                         WertSensor8A1 += Form1.DataGridView1.Rows(G).Cells(4).Value
-                    Else : WertSensor8A1 = 0
+                    Else : WertSensor8A1 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(5).Value.ToString <> "No CT" Then
                         WertSensor8A2 += Form1.DataGridView1.Rows(G).Cells(5).Value
-                    Else : WertSensor8A2 = 0
+                    Else : WertSensor8A2 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(6).Value.ToString <> "No CT" Then
                         WertSensor8A3 += Form1.DataGridView1.Rows(G).Cells(6).Value
-                    Else : WertSensor8A3 = 0
+                    Else : WertSensor8A3 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(7).Value.ToString <> "No CT" Then
                         WertSensor8A4 += Form1.DataGridView1.Rows(G).Cells(7).Value
-                    Else : WertSensor8A4 = 0
+                    Else : WertSensor8A4 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(8).Value.ToString <> "No CT" Then
                         WertSensor8A5 += Form1.DataGridView1.Rows(G).Cells(8).Value
-                    Else : WertSensor8A5 = 0
+                    Else : WertSensor8A5 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(9).Value.ToString <> "No CT" Then
                         WertSensor8A6 += Form1.DataGridView1.Rows(G).Cells(9).Value
-                    Else : WertSensor8A6 = 0
+                    Else : WertSensor8A6 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(10).Value.ToString <> "No CT" Then
                         WertSensor8A7 += Form1.DataGridView1.Rows(G).Cells(10).Value
-                    Else : WertSensor8A7 = 0
+                    Else : WertSensor8A7 += 0
                     End If
 
                     If Form1.DataGridView1.Rows(G).Cells(11).Value.ToString <> "No CT" Then
                         WertSensor8A8 += Form1.DataGridView1.Rows(G).Cells(11).Value
-                    Else : WertSensor8A8 = 0
+                    Else : WertSensor8A8 += 0
                     End If
 
                     If Form1.DataGridView1.Rows(G).Cells(12).Value.ToString <> "No CT" Then
                         WertSensor50A1 += Form1.DataGridView1.Rows(G).Cells(12).Value
-                    Else : WertSensor50A1 = 0
+                    Else : WertSensor50A1 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(13).Value.ToString <> "No CT" Then
                         WertSensor50A2 += Form1.DataGridView1.Rows(G).Cells(13).Value
-                    Else : WertSensor50A2 = 0
+                    Else : WertSensor50A2 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(14).Value.ToString <> "No CT" Then
                         WertSensor50A3 += Form1.DataGridView1.Rows(G).Cells(14).Value
-                    Else : WertSensor50A3 = 0
+                    Else : WertSensor50A3 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(15).Value.ToString <> "No CT" Then
                         WertSensor50A4 += Form1.DataGridView1.Rows(G).Cells(15).Value
-                    Else : WertSensor50A4 = 0
+                    Else : WertSensor50A4 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(16).Value.ToString <> "No CT" Then
                         WertSensor50A5 += Form1.DataGridView1.Rows(G).Cells(16).Value
-                    Else : WertSensor50A5 = 0
+                    Else : WertSensor50A5 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(17).Value.ToString <> "No CT" Then
                         WertSensor50A6 += Form1.DataGridView1.Rows(G).Cells(17).Value
-                    Else : WertSensor50A6 = 0
+                    Else : WertSensor50A6 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(18).Value.ToString.ToString <> "No CT" Then
                         WertSensor50A7 += Form1.DataGridView1.Rows(G).Cells(18).Value
-                    Else : WertSensor50A7 = 0
+                    Else : WertSensor50A7 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(19).Value.ToString.ToString <> "No CT" Then
                         WertSensor50A8 += Form1.DataGridView1.Rows(G).Cells(19).Value
-                    Else : WertSensor50A8 = 0
+                    Else : WertSensor50A8 += 0
                     End If
                 Next
 
@@ -710,17 +709,17 @@ Module Module2
 
         DiagrammAnsichten.Diagramm4.Titles(0).ForeColor = Color.ForestGreen
         DiagrammAnsichten.Diagramm4.Titles(0).Text = "Anteile der L1 & L2 & L3 am Gesamtverbrauch"
-        ' This is outside the Try, as in DiagrammArt3. With no rows, Rows(-1) throws to the
-        ' caller.
-        DiagrammAnsichten.Diagramm4.Titles(1).Text = Left(Form1.DataGridView1.Rows(Form1.DataGridView1.RowCount - 1).Cells(21).Value.ToString, 10) & " - " & Left(Form1.DataGridView1.Rows(0).Cells(21).Value.ToString, 10)
+        ' This is outside the Try, as in DiagrammArt3. With no rows the subtitle keeps its
+        ' previous text.
+        If Form1.DataGridView1.RowCount > 0 Then DiagrammAnsichten.Diagramm4.Titles(1).Text = Left(Form1.DataGridView1.Rows(Form1.DataGridView1.RowCount - 1).Cells(21).Value.ToString, 10) & " - " & Left(Form1.DataGridView1.Rows(0).Cells(21).Value.ToString, 10)
         ' The Then branch is empty on purpose to the code: AbbDia above zero leaves the existing
         ' points untouched.
         If AbbDia > 0 Then
         Else
 
 
-            ' Errors inside this Try are swallowed with no message, unlike DiagrammArt0,
-            ' DiagrammArt1 and DiagrammArt3.
+            ' Errors inside this Try show the full text, as in DiagrammArt0, DiagrammArt1 and
+            ' DiagrammArt3.
             Try
 
 
@@ -744,19 +743,19 @@ Module Module2
                         ' instead of StdFlag.
                         If InStr(Form1.DataGridView1.Rows(Label_Zähler).Cells(20).Value.ToString, "T", CompareMethod.Binary) And InStr(Titeltext, "TAG :") Then
                             'Drei Phasen werden dargestellt
-
+                            WertL1L2L3 = 0 : WertL1 = 0 : WertL2 = 0 'Summen für jede Tageszeile neu
                             For x = 1 To Form1.DataGridView1.RowCount - 1 'Zwischen nullstunden werden NULLEN noch vorhan 20.01.2020
-                                If Form1.DataGridView1.Rows(0).Cells(22).Value <> "00:00" Then
-                                    WertL1L2L3 += Form1.DataGridView1.Rows(x).Cells(1).Value
-                                    WertL1 += Form1.DataGridView1.Rows(x).Cells(2).Value
-                                    WertL2 += Form1.DataGridView1.Rows(x).Cells(3).Value
+                                If Form1.DataGridView1.Rows(x).Cells(22).Value <> "00:00" Then
+                                    WertL1L2L3 += IIf(Form1.DataGridView1.Rows(x).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(1).Value)
+                                    WertL1 += IIf(Form1.DataGridView1.Rows(x).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(2).Value)
+                                    WertL2 += IIf(Form1.DataGridView1.Rows(x).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(3).Value)
                                 Else
 
                                 End If
                             Next
-                            Wert1 = Form1.DataGridView1.Rows(0).Cells(1).Value - WertL1L2L3
-                            Wert2 = Form1.DataGridView1.Rows(0).Cells(2).Value - WertL1
-                            Wert3 = Form1.DataGridView1.Rows(0).Cells(3).Value - WertL2
+                            Wert1 = IIf(Form1.DataGridView1.Rows(0).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(1).Value) - WertL1L2L3
+                            Wert2 = IIf(Form1.DataGridView1.Rows(0).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(2).Value) - WertL1
+                            Wert3 = IIf(Form1.DataGridView1.Rows(0).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(3).Value) - WertL2
                             Wert4 = Wert1 + Wert2 + Wert3
                             NullCheck = True
                         Else
@@ -818,6 +817,7 @@ Module Module2
                 End If
 
             Catch ex As Exception
+                MsgBox(ex.ToString)
             Finally
             End Try
         End If

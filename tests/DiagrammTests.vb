@@ -52,12 +52,12 @@ Public Class DiagrammTests
                         Assert.Equal(SeriesChartType.Line, D.Diagramm1.Series(0).ChartType)
                         Assert.Equal(SeriesChartType.Column, D.Diagramm1.Series("L2").ChartType)
 
-                        ' Torte: Summen der Sensoren 1 bis 8; "No CT" setzt die Summe zurück
+                        ' Torte: Summen der Sensoren 1 bis 8; "No CT" zählt 0
                         D.RadioB_Torten.Checked = True
                         D.RadioB_Torten.PerformClick()
                         Dim Torte As Series = D.Diagramm3.Series(0)
                         Assert.Equal(SeriesChartType.Pie, Torte.ChartType)
-                        Assert.Equal({0.75, 0.4, 0.8, 0.8, 0.8, 0.8, 0.8, 0.8}, Werte(Torte))
+                        Assert.Equal({0.75, 0.6, 0.8, 0.8, 0.8, 0.8, 0.8, 0.8}, Werte(Torte))
                         Assert.Equal("S01", Torte.Points(0).AxisLabel)
 
                         ' gestapelt: nur angehakte Reihen bekommen Punkte
@@ -68,6 +68,17 @@ Public Class DiagrammTests
                         Assert.Equal({1.05, 1.1, 1.2, 1.3}, Werte(D.Diagramm4.Series("L1")))
                         Assert.Empty(D.Diagramm4.Series("L2").Points)
                         Assert.False(D.Diagramm4.Series("L2").Enabled)
+
+                        ' Jahr ohne Tageszeilen: Torte und gestapelt bleiben leer
+                        Fenster.Form1.BJahr.Text = "2022"
+                        Fenster.Form1.RadioButton5.PerformClick()
+                        D.RadioB_Torten.Checked = True
+                        D.RadioB_Torten.PerformClick()
+                        Assert.Empty(Torte.Points)
+                        Assert.Equal(Cursors.Default, D.Cursor)
+                        D.RadioB_StackedBar.Checked = True
+                        D.RadioB_StackedBar.PerformClick()
+                        Assert.Empty(D.Diagramm4.Series("L1").Points)
                     End Sub)
     End Sub
 

@@ -41,20 +41,32 @@ Public Class FilterTests
     <Fact>
     Sub Tag_X_zeigt_Tages_und_Stundenzeilen_und_Stundendiagramm()
         AufUIThread(Sub()
-                        TestDatenbank()
+                        Dim Ordner As String = TestDatenbank()
                         Dim F As EnergyAnalyzer.Form1 = Fenster.Form1
                         F.Show()
                         F.DateTimePicker1.Value = #3/15/2024#
                         F.DateTimePicker1.Checked = True
+                        Antworten("EnergyAnalyzer", DialogResult.OK) ' eine Fehlermeldung ließe die Punkte fehlen
                         F.RadioButton8.PerformClick()
                         Assert.Equal({"T", "S", "S", "S"}, Spalte(20))
                         Assert.Equal({"00:00", "00:00", "01:00", "02:00"}, Spalte(22))
-                        ' Stundendiagramm: die Tageszeile um 00:00 ganz, dann die Stundenzeilen
+                        ' Stundendiagramm: die Tageszeile weniger der Stunden außer 00:00 ("No CT" zählt 0), dann die Stundenzeilen
                         Dim Reihen = Fenster.DiagrammAnsichten.Diagramm0.Series
-                        Assert.Equal({1.2, 0.1, 0.05, 0.025}, Werte(Reihen("L1")))
-                        Assert.Equal({0.6, 0.3, 0.15, 0}, Werte(Reihen("L3")))
+                        Assert.Equal({1.125, 0.1, 0.05, 0.025}, Werte(Reihen("L1")))
+                        Assert.Equal({0.45, 0.3, 0.15, 0}, Werte(Reihen("L3")))
                         Assert.Equal("01:00:00", Reihen("L1").Points(2).AxisLabel)
                         Assert.Equal(Math.Round(CDbl(TagesAbschlag / 24 * 10), 3), Werte(Reihen("Abschlag"))(0))
+
+                        ' zwei Tageszeilen am Tag: jede rechnet mit frischen Summen
+                        CsvDateiEinlesen(CsvDatei(Ordner, "Nachtrag-1DAY.csv", Zeile("03/15/2024 03:00:00", "4", "4", "4")))
+                        F.RadioButton8.PerformClick()
+                        Assert.Equal({0.725, 0.1, 0.05, 0.025, 0.725}, Werte(Reihen("L1")))
+
+                        ' "No CT" in der Tageszeile zählt 0
+                        F.DateTimePicker1.Value = #1/15/2024# ' fragt im Tagesmodus den Tag neu ab
+                        Reihen = Fenster.DiagrammAnsichten.Diagramm0.Series ' neues Diagrammfenster nach dem Datumswechsel
+                        Assert.Equal({1.05}, Werte(Reihen("L1")))
+                        Assert.Equal({0.0}, Werte(Reihen("L3")))
                     End Sub)
     End Sub
 
