@@ -89,7 +89,7 @@ Partial Class Form1
         Me.But_Beenden = New System.Windows.Forms.Button()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.DateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NeueDatenbankErstellenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BeendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripSeparator()
         Me.DatenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NeueDatenEinlesenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -101,7 +101,7 @@ Partial Class Form1
         Me.DatenbankinhaltLöschenToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.AnsichtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EinstellungenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HilfeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InfoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.DatumDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -866,7 +866,7 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.Color.DarkSeaGreen
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.DatenToolStripMenuItem, Me.AnsichtToolStripMenuItem, Me.InfoToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.DatenToolStripMenuItem, Me.AnsichtToolStripMenuItem, Me.HilfeToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1264, 24)
@@ -875,16 +875,16 @@ Partial Class Form1
         '
         'DateiToolStripMenuItem
         '
-        Me.DateiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NeueDatenbankErstellenToolStripMenuItem, Me.ToolStripMenuItem5})
+        Me.DateiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BeendenToolStripMenuItem, Me.ToolStripMenuItem5})
         Me.DateiToolStripMenuItem.Name = "DateiToolStripMenuItem"
         Me.DateiToolStripMenuItem.Size = New System.Drawing.Size(46, 20)
         Me.DateiToolStripMenuItem.Text = "Datei"
         '
-        'NeueDatenbankErstellenToolStripMenuItem
+        'BeendenToolStripMenuItem
         '
-        Me.NeueDatenbankErstellenToolStripMenuItem.Name = "NeueDatenbankErstellenToolStripMenuItem"
-        Me.NeueDatenbankErstellenToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
-        Me.NeueDatenbankErstellenToolStripMenuItem.Text = "Beenden"
+        Me.BeendenToolStripMenuItem.Name = "BeendenToolStripMenuItem"
+        Me.BeendenToolStripMenuItem.Size = New System.Drawing.Size(120, 22)
+        Me.BeendenToolStripMenuItem.Text = "Beenden"
         '
         'ToolStripMenuItem5
         '
@@ -951,12 +951,12 @@ Partial Class Form1
         Me.EinstellungenToolStripMenuItem.Size = New System.Drawing.Size(145, 22)
         Me.EinstellungenToolStripMenuItem.Text = "Einstellungen"
         '
-        'InfoToolStripMenuItem
+        'HilfeToolStripMenuItem
         '
-        Me.InfoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InfoToolStripMenuItem1})
-        Me.InfoToolStripMenuItem.Name = "InfoToolStripMenuItem"
-        Me.InfoToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
-        Me.InfoToolStripMenuItem.Text = "Hilfe"
+        Me.HilfeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InfoToolStripMenuItem1})
+        Me.HilfeToolStripMenuItem.Name = "HilfeToolStripMenuItem"
+        Me.HilfeToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HilfeToolStripMenuItem.Text = "Hilfe"
         '
         'InfoToolStripMenuItem1
         '
@@ -1274,9 +1274,9 @@ Partial Class Form1
     Friend WithEvents DateiToolStripMenuItem As Windows.Forms.ToolStripMenuItem
     Friend WithEvents DatenToolStripMenuItem As Windows.Forms.ToolStripMenuItem
     Friend WithEvents AnsichtToolStripMenuItem As Windows.Forms.ToolStripMenuItem
-    Friend WithEvents InfoToolStripMenuItem As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HilfeToolStripMenuItem As Windows.Forms.ToolStripMenuItem
     Friend WithEvents EinstellungenToolStripMenuItem As Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NeueDatenbankErstellenToolStripMenuItem As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeendenToolStripMenuItem As Windows.Forms.ToolStripMenuItem
     Friend WithEvents NeueDatenEinlesenToolStripMenuItem As Windows.Forms.ToolStripMenuItem
     Friend WithEvents EmporiavuE21DataSet1 As EnergyAnalyzer.EmporiaVUE21DataSet
     Friend WithEvents TableAdapterManager1 As EnergyAnalyzer.EmporiaVUE21DataSetTableAdapters.TableAdapterManager

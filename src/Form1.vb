@@ -152,7 +152,7 @@ Public Class Form1
         Abbruch = True
     End Sub
 
-    Private Sub NeueDatenbankErstellenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NeueDatenbankErstellenToolStripMenuItem.Click
+    Private Sub BeendenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BeendenToolStripMenuItem.Click
         Dim mb As String
         ' CStr turns the MsgBoxResult into its number text ("6" for Yes). The comparison converts
         ' it back to a number to test against vbYes.
