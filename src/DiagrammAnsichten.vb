@@ -12,7 +12,7 @@ Public Class DiagrammAnsichten
   Dim L1L2L3 As Double
   Dim nn As Integer
 
-  Private Sub Diagramme_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+  Private Sub DiagrammAnsichten_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     ' Indices 0..4 follow the designer order Abschlag, L1L2L3, L1, L2, L3. Reordering or inserting
     ' series in the designer would give the wrong series the Abschlag width.
