@@ -401,15 +401,7 @@ Module Module2
     Public Sub DiagrammArt3(Titeltext As String, AbbDia As Integer)
         ' Sums each of the sixteen sensor columns over the year's daily rows and shows the sums as
         ' slices of one series.
-        Dim WertSensor8A1 As Single = 0   'Berechnung der sensoren 1 bis 8
-        Dim WertSensor8A2 As Single = 0
-        Dim WertSensor8A3 As Single = 0
-        Dim WertSensor8A4 As Single = 0
-        Dim WertSensor8A5 As Single = 0
-        Dim WertSensor8A6 As Single = 0
-        Dim WertSensor8A7 As Single = 0
-        Dim WertSensor8A8 As Single = 0
-        Dim WertSensor50A1 As Single = 0  'Berechnung der sensoren 9 bis 16
+        Dim WertSensor50A1 As Single = 0   'Berechnung der sensoren 1 bis 8
         Dim WertSensor50A2 As Single = 0
         Dim WertSensor50A3 As Single = 0
         Dim WertSensor50A4 As Single = 0
@@ -417,6 +409,14 @@ Module Module2
         Dim WertSensor50A6 As Single = 0
         Dim WertSensor50A7 As Single = 0
         Dim WertSensor50A8 As Single = 0
+        Dim WertSensor50A9 As Single = 0  'Berechnung der sensoren 9 bis 16
+        Dim WertSensor50A10 As Single = 0
+        Dim WertSensor50A11 As Single = 0
+        Dim WertSensor50A12 As Single = 0
+        Dim WertSensor50A13 As Single = 0
+        Dim WertSensor50A14 As Single = 0
+        Dim WertSensor50A15 As Single = 0
+        Dim WertSensor50A16 As Single = 0
 
         Dim NullCheck As Boolean = False
 
@@ -516,97 +516,97 @@ Module Module2
                     ' gives 12.
                     ' Cells 4 to 11 feed the first eight sums, cells 12 to 19 the second eight.
                     If Form1.DataGridView1.Rows(G).Cells(4).Value.ToString <> "No CT" Then
-                        WertSensor8A1 += Form1.DataGridView1.Rows(G).Cells(4).Value
-                    Else : WertSensor8A1 += 0
+                        WertSensor50A1 += Form1.DataGridView1.Rows(G).Cells(4).Value
+                    Else : WertSensor50A1 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(5).Value.ToString <> "No CT" Then
-                        WertSensor8A2 += Form1.DataGridView1.Rows(G).Cells(5).Value
-                    Else : WertSensor8A2 += 0
+                        WertSensor50A2 += Form1.DataGridView1.Rows(G).Cells(5).Value
+                    Else : WertSensor50A2 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(6).Value.ToString <> "No CT" Then
-                        WertSensor8A3 += Form1.DataGridView1.Rows(G).Cells(6).Value
-                    Else : WertSensor8A3 += 0
+                        WertSensor50A3 += Form1.DataGridView1.Rows(G).Cells(6).Value
+                    Else : WertSensor50A3 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(7).Value.ToString <> "No CT" Then
-                        WertSensor8A4 += Form1.DataGridView1.Rows(G).Cells(7).Value
-                    Else : WertSensor8A4 += 0
+                        WertSensor50A4 += Form1.DataGridView1.Rows(G).Cells(7).Value
+                    Else : WertSensor50A4 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(8).Value.ToString <> "No CT" Then
-                        WertSensor8A5 += Form1.DataGridView1.Rows(G).Cells(8).Value
-                    Else : WertSensor8A5 += 0
+                        WertSensor50A5 += Form1.DataGridView1.Rows(G).Cells(8).Value
+                    Else : WertSensor50A5 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(9).Value.ToString <> "No CT" Then
-                        WertSensor8A6 += Form1.DataGridView1.Rows(G).Cells(9).Value
-                    Else : WertSensor8A6 += 0
+                        WertSensor50A6 += Form1.DataGridView1.Rows(G).Cells(9).Value
+                    Else : WertSensor50A6 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(10).Value.ToString <> "No CT" Then
-                        WertSensor8A7 += Form1.DataGridView1.Rows(G).Cells(10).Value
-                    Else : WertSensor8A7 += 0
+                        WertSensor50A7 += Form1.DataGridView1.Rows(G).Cells(10).Value
+                    Else : WertSensor50A7 += 0
                     End If
 
                     If Form1.DataGridView1.Rows(G).Cells(11).Value.ToString <> "No CT" Then
-                        WertSensor8A8 += Form1.DataGridView1.Rows(G).Cells(11).Value
-                    Else : WertSensor8A8 += 0
+                        WertSensor50A8 += Form1.DataGridView1.Rows(G).Cells(11).Value
+                    Else : WertSensor50A8 += 0
                     End If
 
                     If Form1.DataGridView1.Rows(G).Cells(12).Value.ToString <> "No CT" Then
-                        WertSensor50A1 += Form1.DataGridView1.Rows(G).Cells(12).Value
-                    Else : WertSensor50A1 += 0
+                        WertSensor50A9 += Form1.DataGridView1.Rows(G).Cells(12).Value
+                    Else : WertSensor50A9 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(13).Value.ToString <> "No CT" Then
-                        WertSensor50A2 += Form1.DataGridView1.Rows(G).Cells(13).Value
-                    Else : WertSensor50A2 += 0
+                        WertSensor50A10 += Form1.DataGridView1.Rows(G).Cells(13).Value
+                    Else : WertSensor50A10 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(14).Value.ToString <> "No CT" Then
-                        WertSensor50A3 += Form1.DataGridView1.Rows(G).Cells(14).Value
-                    Else : WertSensor50A3 += 0
+                        WertSensor50A11 += Form1.DataGridView1.Rows(G).Cells(14).Value
+                    Else : WertSensor50A11 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(15).Value.ToString <> "No CT" Then
-                        WertSensor50A4 += Form1.DataGridView1.Rows(G).Cells(15).Value
-                    Else : WertSensor50A4 += 0
+                        WertSensor50A12 += Form1.DataGridView1.Rows(G).Cells(15).Value
+                    Else : WertSensor50A12 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(16).Value.ToString <> "No CT" Then
-                        WertSensor50A5 += Form1.DataGridView1.Rows(G).Cells(16).Value
-                    Else : WertSensor50A5 += 0
+                        WertSensor50A13 += Form1.DataGridView1.Rows(G).Cells(16).Value
+                    Else : WertSensor50A13 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(17).Value.ToString <> "No CT" Then
-                        WertSensor50A6 += Form1.DataGridView1.Rows(G).Cells(17).Value
-                    Else : WertSensor50A6 += 0
+                        WertSensor50A14 += Form1.DataGridView1.Rows(G).Cells(17).Value
+                    Else : WertSensor50A14 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(18).Value.ToString.ToString <> "No CT" Then
-                        WertSensor50A7 += Form1.DataGridView1.Rows(G).Cells(18).Value
-                    Else : WertSensor50A7 += 0
+                        WertSensor50A15 += Form1.DataGridView1.Rows(G).Cells(18).Value
+                    Else : WertSensor50A15 += 0
                     End If
                     If Form1.DataGridView1.Rows(G).Cells(19).Value.ToString.ToString <> "No CT" Then
-                        WertSensor50A8 += Form1.DataGridView1.Rows(G).Cells(19).Value
-                    Else : WertSensor50A8 += 0
+                        WertSensor50A16 += Form1.DataGridView1.Rows(G).Cells(19).Value
+                    Else : WertSensor50A16 += 0
                     End If
                 Next
 
                 ' Both groups go into series 0, so with both boxes checked the pie has sixteen
-                ' slices. The X labels are Sensor50A1 to Sensor50A16 for all sixteen sums,
-                ' including the WertSensor8A values. Each slice is plotted at a tenth of its sum.
+                ' slices. Each sum WertSensor50An gets the label Sensor50An and is plotted at a
+                ' tenth of its value.
                 If Form1.CheckBox6.Checked = True Then
                     'sensoren 1 bis 8
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A1, WertSensor8A1 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A2, WertSensor8A2 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A3, WertSensor8A3 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A4, WertSensor8A4 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A5, WertSensor8A5 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A6, WertSensor8A6 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A7, WertSensor8A7 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A8, WertSensor8A8 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A1, WertSensor50A1 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A2, WertSensor50A2 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A3, WertSensor50A3 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A4, WertSensor50A4 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A5, WertSensor50A5 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A6, WertSensor50A6 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A7, WertSensor50A7 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A8, WertSensor50A8 / 10)
                 End If
                 If Form1.CheckBox7.Checked = True Then
                     'sensoren 9 bis 16
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A9, WertSensor50A1 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A10, WertSensor50A2 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A11, WertSensor50A3 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A12, WertSensor50A4 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A13, WertSensor50A5 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A14, WertSensor50A6 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A15, WertSensor50A7 / 10)
-                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A16, WertSensor50A8 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A9, WertSensor50A9 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A10, WertSensor50A10 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A11, WertSensor50A11 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A12, WertSensor50A12 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A13, WertSensor50A13 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A14, WertSensor50A14 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A15, WertSensor50A15 / 10)
+                    DiagrammAnsichten.Diagramm3.Series(0).Points.AddXY(Sensor50A16, WertSensor50A16 / 10)
                 End If
 
             End If
