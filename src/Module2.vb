@@ -21,7 +21,7 @@ Module Module2
         Dim WertGes As Single
         Dim NullCheck As Boolean = False
         Dim TagesAbschlagEuro As Single
-        Dim TagesAbschlagCent As Single
+        Dim StundenAbschlagEuro As Single
         Dim PreisJeKWH1Quartal As Single
         Dim Uhrzeiten() As String = Nothing
         ' Monthly payment less the monthly base price, times 12 months and 100, spread over 365
@@ -30,7 +30,7 @@ Module Module2
         ' NaN when the difference is also 0.
         TagesAbschlagEuro = ((MonatlicheAbschlagsZahlungInEuro - MonatlicherStromGrundpreisInEURO) * 12.0# * 100.0# / 365.0#) / PreisJeKWH1QuartalInEURO
         ' The hourly share of the same value. Example: 547.9 / 24 = 22.83.
-        TagesAbschlagCent = TagesAbschlagEuro / 24
+        StundenAbschlagEuro = TagesAbschlagEuro / 24
         PreisJeKWH1Quartal = PreisJeKWH1QuartalInEURO
         ' One label slot per grid row, as counted at this point. The loop below indexes it by the
         ' grid's row count.
@@ -110,7 +110,7 @@ Module Module2
                         ' different series line up by these text labels.
                         Uhrzeiten(Label_Zähler) = Right(Form1.DataGridView1.Rows(Label_Zähler).Cells(0).Value.ToString, 8)
                         DiagrammAnsichten.Diagramm0.ChartAreas(0).AxisX.Title = "Uhrzeit (Std)"
-                        DiagrammAnsichten.Diagramm0.Series("Abschlag").Points.AddXY(Uhrzeiten(Label_Zähler), TagesAbschlagCent * 10)
+                        DiagrammAnsichten.Diagramm0.Series("Abschlag").Points.AddXY(Uhrzeiten(Label_Zähler), StundenAbschlagEuro * 10)
                         If Label_Zähler = 0 Then
                             Strde = Form1.DataGridView1.Rows(Label_Zähler).Cells(21).Value
                         End If
@@ -236,12 +236,12 @@ Module Module2
         Dim WertGes As Single
         Dim NullCheck As Boolean = False
         Dim TagesAbschlagEuro As Single
-        Dim TagesAbschlagCent As Single
+        Dim StundenAbschlagEuro As Single
         Dim PreisJeKWH1Quartal As Single
         Dim Uhrzeiten() As String = Nothing
         ' Same formula as in DiagrammArt0 and DiagrammArt4; a change must go into all three.
         TagesAbschlagEuro = ((MonatlicheAbschlagsZahlungInEuro - MonatlicherStromGrundpreisInEURO) * 12.0# * 100.0# / 365.0#) / PreisJeKWH1QuartalInEURO
-        TagesAbschlagCent = TagesAbschlagEuro / 24
+        StundenAbschlagEuro = TagesAbschlagEuro / 24
         PreisJeKWH1Quartal = PreisJeKWH1QuartalInEURO
         ReDim Uhrzeiten(Form1.DataGridView1.RowCount - 1)
 
@@ -304,7 +304,7 @@ Module Module2
                         'REINFÜGEN 29.08.2019 
                         Uhrzeiten(Label_Zähler) = Right(Form1.DataGridView1.Rows(Label_Zähler).Cells(0).Value.ToString, 8)
                         DiagrammAnsichten.Diagramm1.ChartAreas(0).AxisX.Title = "Uhrzeit (Std)"
-                        DiagrammAnsichten.Diagramm1.Series("Abschlag").Points.AddXY(Uhrzeiten(Label_Zähler), TagesAbschlagCent * 10)
+                        DiagrammAnsichten.Diagramm1.Series("Abschlag").Points.AddXY(Uhrzeiten(Label_Zähler), StundenAbschlagEuro * 10)
                         'bis hierher 29 08 2019
                         If Label_Zähler = 0 Then
                             Strde = Form1.DataGridView1.Rows(Label_Zähler).Cells(21).Value
@@ -646,12 +646,12 @@ Module Module2
         Dim WertAbschlagStd As Single
         Dim NullCheck As Boolean = False
         Dim TagesAbschlagEuro As Single
-        Dim TagesAbschlagCent As Single
+        Dim StundenAbschlagEuro As Single
         Dim PreisJeKWH1Quartal As Single
         Dim Uhrzeiten() As String = Nothing
         ' Same formula as in DiagrammArt0 and DiagrammArt1; a change must go into all three.
         TagesAbschlagEuro = ((MonatlicheAbschlagsZahlungInEuro - MonatlicherStromGrundpreisInEURO) * 12.0# * 100.0# / 365.0#) / PreisJeKWH1QuartalInEURO
-        TagesAbschlagCent = TagesAbschlagEuro / 24
+        StundenAbschlagEuro = TagesAbschlagEuro / 24
         PreisJeKWH1Quartal = PreisJeKWH1QuartalInEURO
         ReDim Uhrzeiten(Form1.DataGridView1.RowCount - 1)
 
@@ -804,7 +804,7 @@ Module Module2
                                 WertAbschlag = TagesAbschlagEuro * 10
                                 DiagrammAnsichten.Diagramm4.Series("Abschlag").Points.AddXY(Uhrzeiten(Label_Zähler), WertAbschlag)
                             Else
-                                WertAbschlagStd = TagesAbschlagCent * 10
+                                WertAbschlagStd = StundenAbschlagEuro * 10
                                 DiagrammAnsichten.Diagramm4.Series("Abschlag").Points.AddXY(Uhrzeiten(Label_Zähler), WertAbschlagStd)
                             End If
                         End If
