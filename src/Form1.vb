@@ -46,8 +46,6 @@ Public Class Form1
         If FileExists(DatenbankLocation & DatenbankName) = True Then
             Dim Conn_String As String
             Conn_String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & DatenbankLocation & DatenbankName & ";"
-            Dim verbindung As OleDbConnection = New OleDbConnection(Conn_String)
-            Dim CommandText As String = ""
             Dim da As OleDbDataAdapter
             Dim Tagestabelle As DataTable
             ' OLE DB binds the ? placeholders by position, not by the names given below, so the
@@ -153,11 +151,7 @@ Public Class Form1
     End Sub
 
     Private Sub BeendenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BeendenToolStripMenuItem.Click
-        Dim mb As String
-        ' CStr turns the MsgBoxResult into its number text ("6" for Yes). The comparison converts
-        ' it back to a number to test against vbYes.
-        mb = CStr(MsgBox("Wirklich beenden?", vbYesNo, "Pogramm beenden"))
-        If mb = vbYes Then
+        If MsgBox("Wirklich beenden?", vbYesNo, "Pogramm beenden") = vbYes Then
             DiagrammAnsichten.Close()
             ' Close raises FormClosing, which saves the settings, before End stops the process.
             Me.Close()
@@ -229,7 +223,6 @@ Public Class Form1
         Try
             Dim Conn_String As String
             Conn_String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & DatenbankLocation & DatenbankName & ";"
-            Dim verbindung As OleDbConnection = New OleDbConnection(Conn_String)
             Dim da As OleDbDataAdapter
             Dim Tagestabelle As DataTable
             ' % is the wildcard here, so "%2024%" matches the year anywhere in GermanDate's text,
@@ -309,14 +302,10 @@ Public Class Form1
     Private Sub RadioButton2_Click(sender As Object, e As EventArgs) Handles RadioButton2.Click
         Dim Conn_String As String
         Conn_String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & DatenbankLocation & DatenbankName & ";"
-        Dim verbindung As OleDbConnection = New OleDbConnection(Conn_String)
         Dim da As OleDbDataAdapter
         Dim Tagestabelle As DataTable
-        Dim z1 As String = ""
         Dim DatumVon As Date
         Dim DatumBis As Date
-        Dim Dmin As String
-        Dim Dmax As String
 
         Me.BringToFront()
 
@@ -384,18 +373,14 @@ Public Class Form1
         DateTimePicker2.Enabled = False
         If DateTimePicker1.Checked = True Then
             Conn_String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & DatenbankLocation & DatenbankName & ";"
-            Dim verbindung As OleDbConnection = New OleDbConnection(Conn_String)
             Dim da As OleDbDataAdapter
             Dim Tagestabelle As DataTable
-            Dim z1 As String = ""
             Dim DatumVon As Date
             Dim DatumBis As Date
-            Dim Dmin As String
             ' Left(..., 10) keeps the date part of the picker text. This assumes a 10-character
             ' date such as "15.03.2024" at the start.
             DatumVon = CDate(Strings.Left(DateTimePicker1.Value, 10))
             DatumBis = CDate(Strings.Left(DateTimePicker2.Value, 10))
-            Dmin = Strings.Left(DateTimePicker1.Value, 10)
 
 
             ' AND binds tighter than OR, so this reads as the T row of the day or the S rows of
@@ -439,19 +424,13 @@ Public Class Form1
 
         Dim Conn_String As String
         Conn_String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & DatenbankLocation & DatenbankName & ";"
-        Dim verbindung As OleDbConnection = New OleDbConnection(Conn_String)
         Dim da As OleDbDataAdapter
         Dim Tagestabelle As DataTable
-        Dim z1 As String = ""
         Dim DatumVon As Date
         Dim DatumBis As Date
-        Dim DateN_von As String
-        Dim DateN_bis As String
 
         DatumVon = CDate(Strings.Left(DateTimePicker1.Value, 10))
         DatumBis = CDate(Strings.Left(DateTimePicker2.Value, 10))
-        DateN_von = CStr(DateTimePicker1.Value)
-        DateN_bis = CStr(DateTimePicker2.Value)
 
         Dim WhereString As String = "Select * FROM Verbrauch WHERE GermanDate BETWEEN cdate(?) AND cdate(?) AND SMHTWMJ = 'T' ORDER BY GermanDate"
 
@@ -488,24 +467,15 @@ Public Class Form1
 
     Private Sub RadioButton5_Click(sender As Object, e As EventArgs) Handles RadioButton5.Click
         Dim Conn_String As String
-        Dim NameString As String    ' Anzeigen im Statusfeld
-        Dim BisDatum As String    ' Anzeigen im Statusfeld
-        Dim VonDatum As String    ' Anzeigen im Statusfeld
 
         DateTimePicker1.Enabled = False
         DateTimePicker2.Enabled = False
 
-        BisDatum = Mid(CStr(DateTimePicker1.Value), 7, 4)
-
         Conn_String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & DatenbankLocation & DatenbankName & ";"
-        Dim verbindung As OleDbConnection = New OleDbConnection(Conn_String)
         Dim da As OleDbDataAdapter
         Dim Tagestabelle As DataTable
-        Dim z1 As String = ""
         Dim DatumVon As Date
         Dim DatumBis As Date
-        Dim Dmin As String
-        Dim Dmax As String
         DatumVon = CDate(Strings.Left(DateTimePicker1.Value, 10))
         DatumBis = CDate(Strings.Left(DateTimePicker2.Value, 10))
         RadioButton3.Enabled = True
@@ -550,25 +520,16 @@ Public Class Form1
     End Sub
 
     Private Sub TabelleninhaltInTextdateiSpeichernToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles TabelleninhaltInTextdateiSpeichernToolStripMenuItem1.Click
-        Dim Text1 As String
-        Dim MB As String
 
         Try
 
-            MB = CStr(MsgBox("Nur Energie-Stundendaten werden hier abgelegt!" & Chr(13) & Chr(10) & AppPath, vbYesNo, "Datenbestand als TxT-Format speichern"))
-
-            If MB = vbYes Then
+            If MsgBox("Nur Energie-Stundendaten werden hier abgelegt!" & Chr(13) & Chr(10) & AppPath, vbYesNo, "Datenbestand als TxT-Format speichern") = vbYes Then
                 Dim Conn_String As String
-                Dim NameString As String    ' Anzeigen im Statusfeld
                 Conn_String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & DatenbankLocation & DatenbankName & ";"
-                Dim verbindung As OleDbConnection = New OleDbConnection(Conn_String)
                 Dim da As OleDbDataAdapter
                 Dim Tagestabelle As DataTable
-                Dim z1 As String = ""
                 Dim DatumVon As Date
                 Dim DatumBis As Date
-                Dim Dmin As String
-                Dim Dmax As String
                 DatumVon = CDate(Strings.Left(DateTimePicker1.Value, 10))
                 DatumBis = CDate(Strings.Left(DateTimePicker2.Value, 10))
 
@@ -608,25 +569,16 @@ Public Class Form1
 
 
     Private Sub AlleDatenInTextdateiSpeichernToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AlleDatenInTextdateiSpeichernToolStripMenuItem.Click
-        Dim Text1 As String
-        Dim MB As String
 
         Try
 
-            MB = CStr(MsgBox("Die Gesamten Energiedaten werden hier abgelegt!" & Chr(13) & Chr(10) & AppPath, vbYesNo, "Datenbestand als TxT-Format speichern"))
-
-            If MB = vbYes Then
+            If MsgBox("Die Gesamten Energiedaten werden hier abgelegt!" & Chr(13) & Chr(10) & AppPath, vbYesNo, "Datenbestand als TxT-Format speichern") = vbYes Then
                 Dim Conn_String As String
-                Dim NameString As String    ' Anzeigen im Statusfeld
                 Conn_String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & DatenbankLocation & DatenbankName & ";"
-                Dim verbindung As OleDbConnection = New OleDbConnection(Conn_String)
                 Dim da As OleDbDataAdapter
                 Dim Tagestabelle As DataTable
-                Dim z1 As String = ""
                 Dim DatumVon As Date
                 Dim DatumBis As Date
-                Dim Dmin As String
-                Dim Dmax As String
                 DatumVon = CDate(Strings.Left(DateTimePicker1.Value, 10))
                 DatumBis = CDate(Strings.Left(DateTimePicker2.Value, 10))
 

@@ -16,13 +16,9 @@ Module Module2
         Dim WertL1L2L3 As Single = 0
         Dim WertL1 As Single = 0
         Dim WertL2 As Single = 0
-        Dim WertL3 As Single = 0
-        Dim Uhrzeitl As String
-        Dim WertGes As Single
         Dim NullCheck As Boolean = False
         Dim TagesAbschlagEuro As Single
         Dim StundenAbschlagEuro As Single
-        Dim PreisJeKWH1Quartal As Single
         Dim Uhrzeiten() As String = Nothing
         ' Monthly payment less the monthly base price, times 12 months and 100, spread over 365
         ' days, then divided by the price per kWh. Example: (60 - 10) * 12 * 100 / 365 = 164.38,
@@ -31,7 +27,6 @@ Module Module2
         TagesAbschlagEuro = ((MonatlicheAbschlagsZahlungInEuro - MonatlicherStromGrundpreisInEURO) * 12.0# * 100.0# / 365.0#) / PreisJeKWH1QuartalInEURO
         ' The hourly share of the same value. Example: 547.9 / 24 = 22.83.
         StundenAbschlagEuro = TagesAbschlagEuro / 24
-        PreisJeKWH1Quartal = PreisJeKWH1QuartalInEURO
         ' One label slot per grid row, as counted at this point. The loop below indexes it by the
         ' grid's row count.
         ReDim Uhrzeiten(Form1.DataGridView1.RowCount - 1)
@@ -101,7 +96,6 @@ Module Module2
                 ' Cells are read by position (0 to 3 and 20 to 22), so the grid's column order
                 ' must match the Verbrauch table.
                 For Label_Zähler = 0 To Form1.DataGridView1.RowCount - 1 'wenn noch etwas drin steht
-                    Uhrzeitl = Val(Uhrzeiten(Label_Zähler))
 
                     If StdFlag = True Then
                         DiagrammAnsichten.Diagramm0.Titles(0).Text = "Stundenverbrauch " & Form1.BJahr.Text
@@ -231,18 +225,13 @@ Module Module2
         Dim WertL1L2L3 As Single = 0
         Dim WertL1 As Single = 0
         Dim WertL2 As Single = 0
-        Dim WertL3 As Single = 0
-        Dim Uhrzeitl As Single
-        Dim WertGes As Single
         Dim NullCheck As Boolean = False
         Dim TagesAbschlagEuro As Single
         Dim StundenAbschlagEuro As Single
-        Dim PreisJeKWH1Quartal As Single
         Dim Uhrzeiten() As String = Nothing
         ' Same formula as in DiagrammArt0 and DiagrammArt4; a change must go into all three.
         TagesAbschlagEuro = ((MonatlicheAbschlagsZahlungInEuro - MonatlicherStromGrundpreisInEURO) * 12.0# * 100.0# / 365.0#) / PreisJeKWH1QuartalInEURO
         StundenAbschlagEuro = TagesAbschlagEuro / 24
-        PreisJeKWH1Quartal = PreisJeKWH1QuartalInEURO
         ReDim Uhrzeiten(Form1.DataGridView1.RowCount - 1)
 
 
@@ -298,7 +287,6 @@ Module Module2
 
             If Form1.DataGridView1.RowCount > 0 Then 'Diagramm wird mit Inhalt gefüllt
                 For Label_Zähler = 0 To Form1.DataGridView1.RowCount - 1 'wenn noch etwas drin steht
-                    Uhrzeitl = Val(Uhrzeiten(Label_Zähler))
                     If StdFlag = True Then
                         DiagrammAnsichten.Diagramm1.Titles(0).Text = "Stundenverbrauch " & Form1.BJahr.Text
                         'REINFÜGEN 29.08.2019 
@@ -425,10 +413,8 @@ Module Module2
         ' location must end with a path separator. The Jet 4.0 provider is 32-bit only, so the
         ' process must run as x86.
         Dim ConnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DatenbankLocation & DatenbankName & ";"
-        Dim Connection As New OleDbConnection(ConnString)
         Dim Adapter As OleDbDataAdapter
         Dim Table As DataTable
-        Dim Stroms As String = "" 'SQL String (nur T - Tage Werte)
         ' Jet OLE DB binds ? parameters by position, so the name "@Jahr" is not matched against
         ' anything. The % on both sides makes GermanDate match wherever it contains the year text.
         ' LIKE 'T' has no wildcard, so only rows whose code is exactly T are read.
@@ -641,18 +627,15 @@ Module Module2
         Dim WertL1L2L3 As Single = 0
         Dim WertL1 As Single = 0
         Dim WertL2 As Single = 0
-        Dim WertL3 As Single = 0
         Dim WertAbschlag As Single
         Dim WertAbschlagStd As Single
         Dim NullCheck As Boolean = False
         Dim TagesAbschlagEuro As Single
         Dim StundenAbschlagEuro As Single
-        Dim PreisJeKWH1Quartal As Single
         Dim Uhrzeiten() As String = Nothing
         ' Same formula as in DiagrammArt0 and DiagrammArt1; a change must go into all three.
         TagesAbschlagEuro = ((MonatlicheAbschlagsZahlungInEuro - MonatlicherStromGrundpreisInEURO) * 12.0# * 100.0# / 365.0#) / PreisJeKWH1QuartalInEURO
         StundenAbschlagEuro = TagesAbschlagEuro / 24
-        PreisJeKWH1Quartal = PreisJeKWH1QuartalInEURO
         ReDim Uhrzeiten(Form1.DataGridView1.RowCount - 1)
 
 
@@ -737,7 +720,6 @@ Module Module2
                 DiagrammAnsichten.Diagramm4.Series(4).Points.Clear() '//clear series points
 
                 If Form1.DataGridView1.RowCount > 0 Then 'Diagramm wird mit Inhalt gefüllt
-                    Dim Zalos As Single = TagesAbschlagEuro
                     For Label_Zähler = 0 To Form1.DataGridView1.RowCount - 1 'wenn noch etwas drin steht
                         ' Same row-0 difference rule as in DiagrammArt0, but switched by Titeltext
                         ' instead of StdFlag.
