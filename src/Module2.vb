@@ -191,16 +191,15 @@ Module Module2
         Finally
         End Try
         ' Checkbox-to-series pairing: CheckBox1 to series 0, CheckBox5 to series 1, and CheckBox2
-        ' to CheckBox4 to series 2 to 4. EinAus and DiagrammArt4 use the same pairing. CInt of
-        ' CheckState gives 0 for Unchecked, 1 for Checked and 2 for Indeterminate, so only
-        ' Unchecked hides a series.
+        ' to CheckBox4 to series 2 to 4. EinAus and DiagrammArt4 use the same pairing. An
+        ' unchecked box hides its series.
         Try
             'Die Anzeige-Checkboxen überprüfen ob die Kurve angezeigt wird
-            DiagrammAnsichten.Diagramm0.Series.Item(0).Enabled = CInt(DiagrammAnsichten.CheckBox1.CheckState)
-            DiagrammAnsichten.Diagramm0.Series.Item(1).Enabled = CInt(DiagrammAnsichten.CheckBox5.CheckState)
-            DiagrammAnsichten.Diagramm0.Series.Item(2).Enabled = CInt(DiagrammAnsichten.CheckBox2.CheckState)
-            DiagrammAnsichten.Diagramm0.Series.Item(3).Enabled = CInt(DiagrammAnsichten.CheckBox3.CheckState)
-            DiagrammAnsichten.Diagramm0.Series.Item(4).Enabled = CInt(DiagrammAnsichten.CheckBox4.CheckState)
+            DiagrammAnsichten.Diagramm0.Series.Item(0).Enabled = DiagrammAnsichten.CheckBox1.Checked
+            DiagrammAnsichten.Diagramm0.Series.Item(1).Enabled = DiagrammAnsichten.CheckBox5.Checked
+            DiagrammAnsichten.Diagramm0.Series.Item(2).Enabled = DiagrammAnsichten.CheckBox2.Checked
+            DiagrammAnsichten.Diagramm0.Series.Item(3).Enabled = DiagrammAnsichten.CheckBox3.Checked
+            DiagrammAnsichten.Diagramm0.Series.Item(4).Enabled = DiagrammAnsichten.CheckBox4.Checked
 
             'Form mit den InhalteN
             DiagrammAnsichten.Diagramm0.Update()
@@ -805,11 +804,11 @@ Module Module2
         End If
         Try
             'Die Anzeige-Checkboxen überprüfen ob die Kurve angezeigt wird
-            DiagrammAnsichten.Diagramm4.Series.Item(0).Enabled = CInt(DiagrammAnsichten.CheckBox1.CheckState)
-            DiagrammAnsichten.Diagramm4.Series.Item(1).Enabled = CInt(DiagrammAnsichten.CheckBox5.CheckState)
-            DiagrammAnsichten.Diagramm4.Series.Item(2).Enabled = CInt(DiagrammAnsichten.CheckBox2.CheckState)
-            DiagrammAnsichten.Diagramm4.Series.Item(3).Enabled = CInt(DiagrammAnsichten.CheckBox3.CheckState)
-            DiagrammAnsichten.Diagramm4.Series.Item(4).Enabled = CInt(DiagrammAnsichten.CheckBox4.CheckState)
+            DiagrammAnsichten.Diagramm4.Series.Item(0).Enabled = DiagrammAnsichten.CheckBox1.Checked
+            DiagrammAnsichten.Diagramm4.Series.Item(1).Enabled = DiagrammAnsichten.CheckBox5.Checked
+            DiagrammAnsichten.Diagramm4.Series.Item(2).Enabled = DiagrammAnsichten.CheckBox2.Checked
+            DiagrammAnsichten.Diagramm4.Series.Item(3).Enabled = DiagrammAnsichten.CheckBox3.Checked
+            DiagrammAnsichten.Diagramm4.Series.Item(4).Enabled = DiagrammAnsichten.CheckBox4.Checked
 
             'Form mit den InhalteN
             DiagrammAnsichten.Diagramm4.Update()
@@ -828,25 +827,25 @@ Module Module2
     Public Sub EinAus()
         'Die Anzeige-Checkboxen überprüfen ob die Kurve angezeigt wird
 
-        DiagrammAnsichten.Diagramm0.Series.Item(0).Enabled = CInt(DiagrammAnsichten.CheckBox1.CheckState)
-        DiagrammAnsichten.Diagramm0.Series.Item(2).Enabled = CInt(DiagrammAnsichten.CheckBox2.CheckState)
-        DiagrammAnsichten.Diagramm0.Series.Item(3).Enabled = CInt(DiagrammAnsichten.CheckBox3.CheckState)
-        DiagrammAnsichten.Diagramm0.Series.Item(4).Enabled = CInt(DiagrammAnsichten.CheckBox4.CheckState)
-        DiagrammAnsichten.Diagramm0.Series.Item(1).Enabled = CInt(DiagrammAnsichten.CheckBox5.CheckState)
+        DiagrammAnsichten.Diagramm0.Series.Item(0).Enabled = DiagrammAnsichten.CheckBox1.Checked
+        DiagrammAnsichten.Diagramm0.Series.Item(2).Enabled = DiagrammAnsichten.CheckBox2.Checked
+        DiagrammAnsichten.Diagramm0.Series.Item(3).Enabled = DiagrammAnsichten.CheckBox3.Checked
+        DiagrammAnsichten.Diagramm0.Series.Item(4).Enabled = DiagrammAnsichten.CheckBox4.Checked
+        DiagrammAnsichten.Diagramm0.Series.Item(1).Enabled = DiagrammAnsichten.CheckBox5.Checked
 
 
-        DiagrammAnsichten.Diagramm1.Series.Item(0).Enabled = CInt(DiagrammAnsichten.CheckBox1.CheckState)
-        DiagrammAnsichten.Diagramm1.Series.Item(2).Enabled = CInt(DiagrammAnsichten.CheckBox2.CheckState)
-        DiagrammAnsichten.Diagramm1.Series.Item(3).Enabled = CInt(DiagrammAnsichten.CheckBox3.CheckState)
-        DiagrammAnsichten.Diagramm1.Series.Item(4).Enabled = CInt(DiagrammAnsichten.CheckBox4.CheckState)
-        DiagrammAnsichten.Diagramm1.Series.Item(1).Enabled = CInt(DiagrammAnsichten.CheckBox5.CheckState)
+        DiagrammAnsichten.Diagramm1.Series.Item(0).Enabled = DiagrammAnsichten.CheckBox1.Checked
+        DiagrammAnsichten.Diagramm1.Series.Item(2).Enabled = DiagrammAnsichten.CheckBox2.Checked
+        DiagrammAnsichten.Diagramm1.Series.Item(3).Enabled = DiagrammAnsichten.CheckBox3.Checked
+        DiagrammAnsichten.Diagramm1.Series.Item(4).Enabled = DiagrammAnsichten.CheckBox4.Checked
+        DiagrammAnsichten.Diagramm1.Series.Item(1).Enabled = DiagrammAnsichten.CheckBox5.Checked
 
         'Die Anzeige-Checkboxen überprüfen ob die Kurve angezeigt wird
-        DiagrammAnsichten.Diagramm4.Series.Item(0).Enabled = CInt(DiagrammAnsichten.CheckBox1.CheckState)
-        DiagrammAnsichten.Diagramm4.Series.Item(2).Enabled = CInt(DiagrammAnsichten.CheckBox2.CheckState)
-        DiagrammAnsichten.Diagramm4.Series.Item(3).Enabled = CInt(DiagrammAnsichten.CheckBox3.CheckState)
-        DiagrammAnsichten.Diagramm4.Series.Item(4).Enabled = CInt(DiagrammAnsichten.CheckBox4.CheckState)
-        DiagrammAnsichten.Diagramm4.Series.Item(1).Enabled = CInt(DiagrammAnsichten.CheckBox5.CheckState)
+        DiagrammAnsichten.Diagramm4.Series.Item(0).Enabled = DiagrammAnsichten.CheckBox1.Checked
+        DiagrammAnsichten.Diagramm4.Series.Item(2).Enabled = DiagrammAnsichten.CheckBox2.Checked
+        DiagrammAnsichten.Diagramm4.Series.Item(3).Enabled = DiagrammAnsichten.CheckBox3.Checked
+        DiagrammAnsichten.Diagramm4.Series.Item(4).Enabled = DiagrammAnsichten.CheckBox4.Checked
+        DiagrammAnsichten.Diagramm4.Series.Item(1).Enabled = DiagrammAnsichten.CheckBox5.Checked
 
     End Sub
 
