@@ -117,10 +117,10 @@ Public Class Form1
         Else
             ' The End statement below stops the process at once. FormClosing is not raised, so
             ' SpeichernINI does not run on this path.
-            MessageBox.Show("Datenbank wurde nicht gefunden!" & Chr(13) & Chr(10) &
-                            "Bitte überprüfen Sie ob sich die Datenbank " & Chr(13) & Chr(10) &
-                            DatenbankLocation & DatenbankName & Chr(13) & Chr(10) &
-                            " an diesem Ort befindet." & Chr(13) & Chr(10) &
+            MessageBox.Show("Datenbank wurde nicht gefunden!" & vbCrLf &
+                            "Bitte überprüfen Sie ob sich die Datenbank " & vbCrLf &
+                            DatenbankLocation & DatenbankName & vbCrLf &
+                            " an diesem Ort befindet." & vbCrLf &
                             "Programmstart wird abgebrochen.", "Dateifehler")
             End
 
@@ -523,7 +523,7 @@ Public Class Form1
 
         Try
 
-            If MsgBox("Nur Energie-Stundendaten werden hier abgelegt!" & Chr(13) & Chr(10) & AppPath, vbYesNo, "Datenbestand als TxT-Format speichern") = vbYes Then
+            If MsgBox("Nur Energie-Stundendaten werden hier abgelegt!" & vbCrLf & AppPath, vbYesNo, "Datenbestand als TxT-Format speichern") = vbYes Then
                 Dim Conn_String As String
                 Conn_String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & DatenbankLocation & DatenbankName & ";"
                 Dim da As OleDbDataAdapter
@@ -572,7 +572,7 @@ Public Class Form1
 
         Try
 
-            If MsgBox("Die Gesamten Energiedaten werden hier abgelegt!" & Chr(13) & Chr(10) & AppPath, vbYesNo, "Datenbestand als TxT-Format speichern") = vbYes Then
+            If MsgBox("Die Gesamten Energiedaten werden hier abgelegt!" & vbCrLf & AppPath, vbYesNo, "Datenbestand als TxT-Format speichern") = vbYes Then
                 Dim Conn_String As String
                 Conn_String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & DatenbankLocation & DatenbankName & ";"
                 Dim da As OleDbDataAdapter
@@ -727,9 +727,9 @@ Public Class Form1
         ToolTip1.ToolTipTitle = "SQL-Filter"
         ToolTip1.IsBalloon = True
         ToolTip1.SetToolTip(Me.BJahr, "- ""JAHR"" 2020-2034  zeigt Tagesdaten des ausgewählten Jahres" &
-                            Chr(13) & Chr(10) &
+                            vbCrLf &
                            "- ""ALLE""  zeigt alle Tagesdaten unabhängig des Jahres" &
-                            Chr(13) & Chr(10) &
+                            vbCrLf &
                            "- ""ALLES""  zeigt alle Daten der Datenbank ungefiltert (Tage & Stunden)")
     End Sub
 

@@ -155,7 +155,7 @@ Module Module1
         ElseIf Skala = "1DAY" Then
             SMHTWMJ = "T"
         Else
-            MsgBox("Unbekannte Zeitskala, die Datei wird übersprungen:" & Chr(13) & Chr(10) & Datei, vbOKOnly, "Neue Daten einlesen")
+            MsgBox("Unbekannte Zeitskala, die Datei wird übersprungen:" & vbCrLf & Datei, vbOKOnly, "Neue Daten einlesen")
             Return 0
         End If
 
@@ -202,7 +202,7 @@ Module Module1
     ' Legt die Datenbank Datei mit der leeren Tabelle Verbrauch an; eine vorhandene Datei bleibt unberührt
     Public Sub Datenbank_und_Tabelle_erstellen(Datei As String)
         If FileExists(Datei) Then
-            MsgBox("Die Datei ist bereits vorhanden und wird nicht überschrieben:" & Chr(13) & Chr(10) & Datei, vbOKOnly, "Neue Datenbank erstellen")
+            MsgBox("Die Datei ist bereits vorhanden und wird nicht überschrieben:" & vbCrLf & Datei, vbOKOnly, "Neue Datenbank erstellen")
             Exit Sub
         End If
         Dim Verbindungstext As String = "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & Datei & ";"
