@@ -56,8 +56,6 @@ Public Class Form1
             ' 15 March with year 2023 the range is "01.01.2023" to "15.03.2023".
             da.SelectCommand.Parameters.AddWithValue("@Bis", Format(Now(), "dd.MM") & "." & Me.BJahr.Text)
             Tagestabelle = New DataTable
-            Dim StdDaten As OleDb.OleDbCommandBuilder
-            StdDaten = New OleDb.OleDbCommandBuilder(da)
             ' FillSchema runs before Fill, so column types and keys come from the database table
             ' rather than being inferred from the returned values.
             da.FillSchema(Tagestabelle, SchemaType.Source)
@@ -230,8 +228,6 @@ Public Class Form1
             da = New OleDbDataAdapter("SELECT * FROM Verbrauch where SMHTWMJ = 'T' AND GermanDate LIKE ? ORDER BY GermanDate", Conn_String)
             da.SelectCommand.Parameters.AddWithValue("@Jahr", "%" & Me.BJahr.Text & "%")
             Tagestabelle = New DataTable
-            Dim StdDaten As OleDb.OleDbCommandBuilder
-            StdDaten = New OleDb.OleDbCommandBuilder(da)
             da.FillSchema(Tagestabelle, SchemaType.Source)
             da.Fill(Tagestabelle)
             DataGridView1.DataSource = Tagestabelle
@@ -324,8 +320,6 @@ Public Class Form1
             da = New OleDbDataAdapter("SELECT * FROM Verbrauch where SMHTWMJ = 'T' AND GermanDate LIKE ? ORDER BY GermanDate", Conn_String)  ' nur die ganz-Tagesdaten
             da.SelectCommand.Parameters.AddWithValue("@Jahr", "%" & Me.BJahr.Text & "%")
             Tagestabelle = New DataTable
-            Dim StdDaten As OleDb.OleDbCommandBuilder
-            StdDaten = New OleDb.OleDbCommandBuilder(da)
 
             da.FillSchema(Tagestabelle, SchemaType.Source)
             da.Fill(Tagestabelle)
@@ -391,8 +385,6 @@ Public Class Form1
             da.SelectCommand.Parameters.AddWithValue("@Tag1", CStr(DatumVon))
             da.SelectCommand.Parameters.AddWithValue("@Tag2", CStr(DatumVon))
             Tagestabelle = New DataTable
-            Dim StdDaten As OleDb.OleDbCommandBuilder
-            StdDaten = New OleDb.OleDbCommandBuilder(da)
 
             da.FillSchema(Tagestabelle, SchemaType.Source)
             da.Fill(Tagestabelle)
@@ -442,8 +434,6 @@ Public Class Form1
             da.SelectCommand.Parameters.AddWithValue("@Von", CStr(DatumVon))
             da.SelectCommand.Parameters.AddWithValue("@Bis", CStr(DatumBis))
             Tagestabelle = New DataTable
-            Dim StdDaten As OleDb.OleDbCommandBuilder
-            StdDaten = New OleDb.OleDbCommandBuilder(da)
 
             da.FillSchema(Tagestabelle, SchemaType.Source)
             da.Fill(Tagestabelle)
@@ -500,8 +490,6 @@ Public Class Form1
         End If
 
         Tagestabelle = New DataTable
-        Dim StdDaten As OleDb.OleDbCommandBuilder
-        StdDaten = New OleDb.OleDbCommandBuilder(da)
 
         da.FillSchema(Tagestabelle, SchemaType.Source)
         da.Fill(Tagestabelle)
@@ -539,8 +527,6 @@ Public Class Form1
                 da.SelectCommand.Parameters.AddWithValue("@Tag1", CStr(DatumVon))
                 da.SelectCommand.Parameters.AddWithValue("@Tag2", CStr(DatumVon))
                 Tagestabelle = New DataTable
-                Dim StdDaten As OleDb.OleDbCommandBuilder
-                StdDaten = New OleDb.OleDbCommandBuilder(da)
 
                 da.FillSchema(Tagestabelle, SchemaType.Source)
                 da.Fill(Tagestabelle)
@@ -585,8 +571,6 @@ Public Class Form1
                 ' No filter is applied: every row of Verbrauch is read, in GermanDate order.
                 da = New OleDbDataAdapter("SELECT * FROM Verbrauch ORDER BY GermanDate", Conn_String)
                 Tagestabelle = New DataTable
-                Dim StdDaten As OleDb.OleDbCommandBuilder
-                StdDaten = New OleDb.OleDbCommandBuilder(da)
 
                 da.FillSchema(Tagestabelle, SchemaType.Source)
                 da.Fill(Tagestabelle)

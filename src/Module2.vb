@@ -420,7 +420,6 @@ Module Module2
         Adapter = New OleDbDataAdapter("SELECT * FROM Verbrauch WHERE GermanDate LIKE ? AND SMHTWMJ LIKE 'T'", ConnString)
         Adapter.SelectCommand.Parameters.AddWithValue("@Jahr", "%" & Form1.BJahr.Text & "%")
         Table = New DataTable
-        Dim TableBuilder As New OleDbCommandBuilder(Adapter)
         ' FillSchema runs first so the table gets the source column types, and a key if the table
         ' has one, before the rows arrive.
         Adapter.FillSchema(Table, SchemaType.Source)

@@ -90,12 +90,6 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
-    ' Das Programm schreibt nie über den Adapter zurück, daher erzeugt der Stellvertreter keine Befehle.
-    Public Class OleDbCommandBuilder
-        Public Sub New(Adapter As OleDbDataAdapter)
-        End Sub
-    End Class
-
     <SqliteFunction(Name:="CDATE", Arguments:=1, FuncType:=FunctionType.Scalar)>
     Public Class JetCDate
         Inherits SqliteFunction
