@@ -6,12 +6,6 @@ Imports System.Windows
 
 Public Class DiagrammAnsichten
 
-  Dim L1 As Double
-  Dim L2 As Double
-  Dim L3 As Double
-  Dim L1L2L3 As Double
-  Dim nn As Integer
-
   Private Sub DiagrammAnsichten_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     ' Indices 0..4 follow the designer order Abschlag, L1L2L3, L1, L2, L3. Reordering or inserting
