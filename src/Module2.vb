@@ -13,9 +13,9 @@ Module Module2
         Dim Strde As String = DAT1
         Dim Stren As String = DAT2
         Dim Wert1, Wert2, Wert3, Wert4 As Single
-        Dim WertL1L2L3 As Single = 0
         Dim WertL1 As Single = 0
         Dim WertL2 As Single = 0
+        Dim WertL3 As Single = 0
         Dim NullCheck As Boolean = False
         Dim TagesAbschlagEuro As Single
         Dim StundenAbschlagEuro As Single
@@ -128,22 +128,22 @@ Module Module2
                     ' The compare is binary, so only an upper-case "T" matches.
                     If InStr(Form1.DataGridView1.Rows(Label_Zähler).Cells(20).Value.ToString, "T", CompareMethod.Binary) And StdFlag = True Then
                         'Drei Phasen werden dargestellt
-                        WertL1L2L3 = 0 : WertL1 = 0 : WertL2 = 0 'Summen für jede Tageszeile neu
+                        WertL1 = 0 : WertL2 = 0 : WertL3 = 0 'Summen für jede Tageszeile neu
                         For x = 1 To Form1.DataGridView1.RowCount - 1 'Zwischen nullstunden werden NULLEN noch vorhan 20.01.2020
                             ' Each later row is tested on its own: rows with "00:00" in cell 22 stay
                             ' out of the sums, and "No CT" counts as zero.
                             If Form1.DataGridView1.Rows(x).Cells(22).Value <> "00:00" Then
-                                WertL1L2L3 += IIf(Form1.DataGridView1.Rows(x).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(1).Value)
-                                WertL1 += IIf(Form1.DataGridView1.Rows(x).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(2).Value)
-                                WertL2 += IIf(Form1.DataGridView1.Rows(x).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(3).Value)
+                                WertL1 += IIf(Form1.DataGridView1.Rows(x).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(1).Value)
+                                WertL2 += IIf(Form1.DataGridView1.Rows(x).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(2).Value)
+                                WertL3 += IIf(Form1.DataGridView1.Rows(x).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(3).Value)
                             Else
                             End If
                         Next
                         ' Row 0 minus the sum of the later rows. Example: row 0 holds 100 and rows
                         ' 1 and 2 hold 30 and 20, giving 50. A "No CT" in row 0 counts as zero.
-                        Wert1 = IIf(Form1.DataGridView1.Rows(0).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(1).Value) - WertL1L2L3
-                        Wert2 = IIf(Form1.DataGridView1.Rows(0).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(2).Value) - WertL1
-                        Wert3 = IIf(Form1.DataGridView1.Rows(0).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(3).Value) - WertL2
+                        Wert1 = IIf(Form1.DataGridView1.Rows(0).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(1).Value) - WertL1
+                        Wert2 = IIf(Form1.DataGridView1.Rows(0).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(2).Value) - WertL2
+                        Wert3 = IIf(Form1.DataGridView1.Rows(0).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(3).Value) - WertL3
                         Wert4 = Wert1 + Wert2 + Wert3
                         ' Setting NullCheck to True makes the next block skip, so this row plots
                         ' the difference values instead of its own cells.
@@ -221,9 +221,9 @@ Module Module2
         Dim Strde As String = DAT1
         Dim Stren As String = DAT2
         Dim Wert1, Wert2, Wert3, Wert4 As Single
-        Dim WertL1L2L3 As Single = 0
         Dim WertL1 As Single = 0
         Dim WertL2 As Single = 0
+        Dim WertL3 As Single = 0
         Dim NullCheck As Boolean = False
         Dim TagesAbschlagEuro As Single
         Dim StundenAbschlagEuro As Single
@@ -310,19 +310,19 @@ Module Module2
                     ' the binary compare.
                     If InStr(Form1.DataGridView1.Rows(Label_Zähler).Cells(20).Value.ToString, "T", CompareMethod.Binary) And StdFlag = True Then
                         'Drei Phasen werden dargestellt
-                        WertL1L2L3 = 0 : WertL1 = 0 : WertL2 = 0 'Summen für jede Tageszeile neu
+                        WertL1 = 0 : WertL2 = 0 : WertL3 = 0 'Summen für jede Tageszeile neu
                         For x = 1 To Form1.DataGridView1.RowCount - 1 'Zwischen nullstunden werden NULLEN noch vorhan 20.01.2020
                             ' As in DiagrammArt0, each later row is tested on its own.
                             If Form1.DataGridView1.Rows(x).Cells(22).Value <> "00:00" Then
-                                WertL1L2L3 += IIf(Form1.DataGridView1.Rows(x).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(1).Value)
-                                WertL1 += IIf(Form1.DataGridView1.Rows(x).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(2).Value)
-                                WertL2 += IIf(Form1.DataGridView1.Rows(x).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(3).Value)
+                                WertL1 += IIf(Form1.DataGridView1.Rows(x).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(1).Value)
+                                WertL2 += IIf(Form1.DataGridView1.Rows(x).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(2).Value)
+                                WertL3 += IIf(Form1.DataGridView1.Rows(x).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(3).Value)
                             Else
                             End If
                         Next
-                        Wert1 = IIf(Form1.DataGridView1.Rows(0).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(1).Value) - WertL1L2L3
-                        Wert2 = IIf(Form1.DataGridView1.Rows(0).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(2).Value) - WertL1
-                        Wert3 = IIf(Form1.DataGridView1.Rows(0).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(3).Value) - WertL2
+                        Wert1 = IIf(Form1.DataGridView1.Rows(0).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(1).Value) - WertL1
+                        Wert2 = IIf(Form1.DataGridView1.Rows(0).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(2).Value) - WertL2
+                        Wert3 = IIf(Form1.DataGridView1.Rows(0).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(3).Value) - WertL3
                         Wert4 = Wert1 + Wert2 + Wert3
                         NullCheck = True
                     Else
@@ -622,9 +622,9 @@ Module Module2
         Dim Strde As String = DAT1
         Dim Stren As String = DAT2
         Dim Wert1, Wert2, Wert3, Wert4 As Single
-        Dim WertL1L2L3 As Single = 0
         Dim WertL1 As Single = 0
         Dim WertL2 As Single = 0
+        Dim WertL3 As Single = 0
         Dim WertAbschlag As Single
         Dim WertAbschlagStd As Single
         Dim NullCheck As Boolean = False
@@ -723,19 +723,19 @@ Module Module2
                         ' instead of StdFlag.
                         If InStr(Form1.DataGridView1.Rows(Label_Zähler).Cells(20).Value.ToString, "T", CompareMethod.Binary) And InStr(Titeltext, "TAG :") Then
                             'Drei Phasen werden dargestellt
-                            WertL1L2L3 = 0 : WertL1 = 0 : WertL2 = 0 'Summen für jede Tageszeile neu
+                            WertL1 = 0 : WertL2 = 0 : WertL3 = 0 'Summen für jede Tageszeile neu
                             For x = 1 To Form1.DataGridView1.RowCount - 1 'Zwischen nullstunden werden NULLEN noch vorhan 20.01.2020
                                 If Form1.DataGridView1.Rows(x).Cells(22).Value <> "00:00" Then
-                                    WertL1L2L3 += IIf(Form1.DataGridView1.Rows(x).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(1).Value)
-                                    WertL1 += IIf(Form1.DataGridView1.Rows(x).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(2).Value)
-                                    WertL2 += IIf(Form1.DataGridView1.Rows(x).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(3).Value)
+                                    WertL1 += IIf(Form1.DataGridView1.Rows(x).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(1).Value)
+                                    WertL2 += IIf(Form1.DataGridView1.Rows(x).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(2).Value)
+                                    WertL3 += IIf(Form1.DataGridView1.Rows(x).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(x).Cells(3).Value)
                                 Else
 
                                 End If
                             Next
-                            Wert1 = IIf(Form1.DataGridView1.Rows(0).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(1).Value) - WertL1L2L3
-                            Wert2 = IIf(Form1.DataGridView1.Rows(0).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(2).Value) - WertL1
-                            Wert3 = IIf(Form1.DataGridView1.Rows(0).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(3).Value) - WertL2
+                            Wert1 = IIf(Form1.DataGridView1.Rows(0).Cells(1).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(1).Value) - WertL1
+                            Wert2 = IIf(Form1.DataGridView1.Rows(0).Cells(2).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(2).Value) - WertL2
+                            Wert3 = IIf(Form1.DataGridView1.Rows(0).Cells(3).Value = "No CT", 0, Form1.DataGridView1.Rows(0).Cells(3).Value) - WertL3
                             Wert4 = Wert1 + Wert2 + Wert3
                             NullCheck = True
                         Else
